@@ -547,11 +547,11 @@ Public Class Setting
             Dim Start_Position_Y As Integer = 0
 
             'physical printer margins
-            Start_Position_X = 0
-            Start_Position_Y = 0
+            Start_Position_X = e.MarginBounds.Left
+            Start_Position_Y = e.MarginBounds.Top
 
-            area_width = area_height
-            area_height = area_width
+            area_width = e.MarginBounds.Width
+            area_height = e.MarginBounds.Height
 
 
             Dim Printing_Area_Width As Integer = area_width / 1

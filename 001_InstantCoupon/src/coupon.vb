@@ -568,10 +568,10 @@ Public Class coupon
         Dim layoutArea As Rectangle
 
         With PrintDocument1.DefaultPageSettings
-            lineHeight = 0
-            twid = 0
-            leftM = 0
-            leftt = 0
+            lineHeight = e.MarginBounds.Height
+            twid = e.MarginBounds.Width
+            leftM = e.MarginBounds.Left
+            leftt = e.MarginBounds.Top
         End With
 
         Dim lpp As Integer = lineHeight / 1
@@ -663,7 +663,7 @@ Public Class coupon
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Try
 
-            If Testconnection Then
+            If Testconnection = False Then
 
                 ' The connection string is rebuilt before reconnecting so a changed ServerPort
                 ' takes effect.

@@ -332,7 +332,7 @@ Public Class Form1
         Try
             Dim request As Net.HttpWebRequest
             Dim response As Net.HttpWebResponse
-            request = Net.WebRequest.Create("https://www.google.co.th/?gws_rd=ssl")
+            request = Net.WebRequest.Create(My.Settings.InternetCheckUrl)
             request.Timeout = 10000 '10 seconds
             response = request.GetResponse
             If response.StatusCode = Net.HttpStatusCode.OK Then
@@ -503,7 +503,7 @@ Public Class Form1
         My.Computer.FileSystem.CopyDirectory(FromLocation, ToLocation, True)
     End Sub
     Private Function GetFileName(ByVal URL As String) As String
-        If URL.IndexOf("\"c) = -1 Then Return String.Empty
-        Return "\" + URL.Substring(URL.LastIndexOf("\"c) + 1)
+        If URL.IndexOf(IO.Path.DirectorySeparatorChar) = -1 Then Return String.Empty
+        Return "\" + URL.Substring(URL.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
     End Function
 End Class

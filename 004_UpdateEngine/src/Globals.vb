@@ -1,0 +1,4 @@
+Module Globals
+    Public manualUpdate As Boolean
+    Public MPath As String = ""
+End Module
