@@ -69,6 +69,10 @@ Namespace Global.System.Data.OleDb
             Return Sqlite.ExecuteNonQuery()
         End Function
 
+        Public Function ExecuteScalar() As Object
+            Return Sqlite.ExecuteScalar()
+        End Function
+
         Public Function ExecuteReader() As OleDbDataReader
             Return New OleDbDataReader With {.Sqlite = Sqlite.ExecuteReader()}
         End Function
