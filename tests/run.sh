@@ -7,13 +7,16 @@ export MONO_IOMAP=all
 for p in 00*/src/*.vbproj tests/*/*.vbproj; do
     dotnet build "$p" -nologo -v q || { echo "build failed: $p"; echo "0 passed, 1 failed"; exit 1; }
 done
-runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+# The runner is copied beside each test assembly, so that Application.StartupPath is the
+# program's folder there, as it is when the program runs.
+runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
 passed=0; failed=0
 for p in tests/*/*.vbproj; do
     name=$(basename "$p" .vbproj)
     dll=$(dirname "$p")/bin/Debug/net48/$name.dll
     out=$(mktemp)
-    (cd "$(dirname "$dll")" && timeout 1200 xvfb-run -a mono "$runner" "$name.dll" -noshadow -parallel none) 2>&1 | tee "$out"
+    cp -n "$runner"/* "$(dirname "$dll")/"
+    (cd "$(dirname "$dll")" && timeout 1200 xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe "$name.dll" -noshadow -parallel none) 2>&1 | tee "$out"
     line=$(grep -E "^ +$name +Total:" "$out")
     if [ -z "$line" ]; then failed=$((failed + 1)); continue; fi
     total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<< "$line")

@@ -474,13 +474,13 @@ Public Class Setting
         ' VB "/" gives a Double and StrDup rounds it to even. With col 30, an 11-character line
         ' gives 9.5 and so 10 spaces, and a 13-character line gives 8.5 and so 8 spaces. A line
         ' longer than 30 gives a negative count, and StrDup throws.
-        Dim space As String = StrDup((col - n) / 2, " ")
+        Dim space As String = StrDup(CInt((col - n) / 2), " ")
         textToPrint &= (space & line1 & ControlChars.NewLine)
 
         Dim line2 As String = Module1.line2
         n = line2.Length
 
-        space = StrDup((col - n) / 2, " ")    'CENTER ALIGNED
+        space = StrDup(CInt((col - n) / 2), " ")    'CENTER ALIGNED
         textToPrint &= (space & line2 & ControlChars.NewLine)
 
     End Sub
@@ -494,11 +494,11 @@ Public Class Setting
 
         line1 = " Login ID :       " & username
         n = line1.Length
-        Dim space As String = StrDup(col - n, " ")
+        Dim space As String = StrDup(CInt(col - n), " ")
         textToPrint &= (line1 & ControlChars.NewLine)
         line1 = " Password :      " & password
         n = line1.Length
-        space = StrDup(col - n, " ")
+        space = StrDup(CInt(col - n), " ")
         textToPrint &= (line1 & ControlChars.NewLine)
         line1 = StrDup(col + 10, "*")
         n = line1.Length
@@ -508,7 +508,7 @@ Public Class Setting
         If room.Length > 0 Then
             line1 = "    *** ROOM / ID:       " & room
             n = line1.Length
-            space = StrDup(col - n, " ")
+            space = StrDup(CInt(col - n), " ")
             textToPrint &= (line1 & ControlChars.NewLine)
             textToPrint &= (ControlChars.NewLine)
         End If
@@ -603,13 +603,13 @@ Public Class Setting
         Panel1.Enabled = sender.checked
     End Sub
 
-    Private Sub TcRegister1_Activated()
+    Private Sub TcRegister1_Activated() Handles TcRegister2.Activated
         license = True
         coupon.Text = getVersion()
 
     End Sub
 
-    Private Sub TcRegister1_DeActivated()
+    Private Sub TcRegister1_DeActivated() Handles TcRegister2.DeActivated
         license = False
         MsgBox("โปรแกรมปรับสถานะเป็นชุดทดลอง", , "หมายเหตุ")
         Dim runver = getVersion()

@@ -13,7 +13,7 @@ Public Class RecoverFileUI
         For Each folder As String In Directory.GetDirectories(BackUpPath)
             ListBox1.Items.Add(Path.GetFileName(folder))
         Next
-        Text = Form1.msg21
+        Text = Form1.msg11
         btnRestore.Text = Form1.msg21
         btnExit.Text = Form1.msg22
         ShowDialog()
