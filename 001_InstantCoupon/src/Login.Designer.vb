@@ -28,7 +28,7 @@ Partial Class Login
         '
         Me.BtnOK.Location = New System.Drawing.Point(120, 45)
         Me.BtnOK.Name = "BtnOK"
-        Me.BtnOK.Size = New System.Drawing.Size(75, 25)
+        Me.BtnOK.Size = New System.Drawing.Size(75, 32)
         Me.BtnOK.TabIndex = 1
         Me.BtnOK.Text = "ตกลง"
         '
@@ -37,7 +37,7 @@ Partial Class Login
         Me.BtnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.BtnCancel.Location = New System.Drawing.Point(205, 45)
         Me.BtnCancel.Name = "BtnCancel"
-        Me.BtnCancel.Size = New System.Drawing.Size(75, 25)
+        Me.BtnCancel.Size = New System.Drawing.Size(75, 32)
         Me.BtnCancel.TabIndex = 2
         Me.BtnCancel.Text = "ยกเลิก"
         '
@@ -45,11 +45,12 @@ Partial Class Login
         '
         Me.AcceptButton = Me.BtnOK
         Me.CancelButton = Me.BtnCancel
-        Me.ClientSize = New System.Drawing.Size(295, 82)
+        Me.ClientSize = New System.Drawing.Size(295, 90)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.TxtPassword)
         Me.Controls.Add(Me.BtnOK)
         Me.Controls.Add(Me.BtnCancel)
+        Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "Login"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -18,16 +18,17 @@ Partial Class PolicyList
         '
         Me.BtnOK.Location = New System.Drawing.Point(197, 232)
         Me.BtnOK.Name = "BtnOK"
-        Me.BtnOK.Size = New System.Drawing.Size(75, 25)
+        Me.BtnOK.Size = New System.Drawing.Size(75, 32)
         Me.BtnOK.TabIndex = 1
         Me.BtnOK.Text = "เลือก"
         '
         'PolicyList
         '
         Me.AcceptButton = Me.BtnOK
-        Me.ClientSize = New System.Drawing.Size(284, 266)
+        Me.ClientSize = New System.Drawing.Size(284, 274)
         Me.Controls.Add(Me.ListBox1)
         Me.Controls.Add(Me.BtnOK)
+        Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(222, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "PolicyList"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
