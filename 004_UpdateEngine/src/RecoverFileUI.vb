@@ -6,11 +6,12 @@ Public Class RecoverFileUI
     Public Sub runRecoverFile(ByVal pAppPath As String, ByVal pBackUpPath As String)
         AppPath = pAppPath
         BackUpPath = pBackUpPath
-        If Not Directory.Exists(BackUpPath) OrElse Directory.GetDirectories(BackUpPath).Length = 0 Then
+        Dim backups As String() = If(Directory.Exists(BackUpPath), Directory.GetDirectories(BackUpPath), {})
+        If backups.Length = 0 Then
             MsgBox(Form1.msg14, , Form1.Msgheader1)
             Exit Sub
         End If
-        For Each folder As String In Directory.GetDirectories(BackUpPath)
+        For Each folder As String In backups
             ListBox1.Items.Add(Path.GetFileName(folder))
         Next
         Text = Form1.msg11

@@ -10,6 +10,8 @@ Module Fixture
     Public OnDialog As Action(Of Form)
     Public ReadOnly Root As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
     Public Const SshPassword As String = "coupontest"
+    ' The server's database reached directly, not through the program's tunnel.
+    Const ServerDb As String = "server=127.0.0.1; port=3306; user id=root; password=YOUR_DB_PASSWORD; database=ibsg"
     Private WithEvents Answer As New Timer With {.Interval = 100}
 
     Private Sub Answer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answer.Tick
@@ -79,7 +81,7 @@ Module Fixture
     ''' <summary>The rows of the server's account table for logins with this prefix, newest last.</summary>
     Function Accounts(ByVal prefix As String) As DataTable
         Dim dt As New DataTable
-        Using server As New MySqlConnection("server=127.0.0.1; port=3306; user id=root; password=YOUR_DB_PASSWORD; database=ibsg")
+        Using server As New MySqlConnection(ServerDb)
             Using da As New MySqlDataAdapter("select a.a_login, a.a_passwd, a.p_id, i.a_id as info from account a left join account_info i on i.a_id = a.a_id where a_login like @p order by a.a_id", server)
                 da.SelectCommand.Parameters.AddWithValue("@p", prefix & "%")
                 da.Fill(dt)
@@ -89,7 +91,7 @@ Module Fixture
     End Function
 
     Sub ClearAccounts()
-        Using server As New MySqlConnection("server=127.0.0.1; port=3306; user id=root; password=YOUR_DB_PASSWORD; database=ibsg")
+        Using server As New MySqlConnection(ServerDb)
             server.Open()
             Call New MySqlCommand("delete from account_info; delete from account", server).ExecuteNonQuery()
         End Using

@@ -48,16 +48,19 @@ Public Class LicenceTests
         s.Close()
     End Sub
 
+    ' True when the box drops the typed character.
+    Private Shared Function Drops(ByVal box As TcTextbox.TcTextBox, ByVal c As Char) As Boolean
+        Dim e As New KeyPressEventArgs(c)
+        box.Controls(0).GetType.GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box.Controls(0), {e})
+        Return e.Handled
+    End Function
+
     <Fact>
     Public Sub NumericBoxesTakeDigitsOnly()
         Dim f As New coupon
         For Each c In {"5"c, "a"c, "-"c}
-            Dim e As New KeyPressEventArgs(c)
-            f.notxt.Controls(0).GetType.GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.notxt.Controls(0), {e})
-            Assert.Equal(c <> "5"c, e.Handled)
+            Assert.Equal(c <> "5"c, Drops(f.notxt, c))
         Next
-        Dim letter As New KeyPressEventArgs("a"c)
-        f.TcTxtID.Controls(0).GetType.GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TcTxtID.Controls(0), {letter})
-        Assert.False(letter.Handled)
+        Assert.False(Drops(f.TcTxtID, "a"c))
     End Sub
 End Class
