@@ -5,7 +5,8 @@
 #  - OpenSSH on 127.0.0.1:22 (the program's tunnel), root login by password $SSH_ROOT_PASSWORD,
 #    in its own mount namespace with a shadow file of its own, so this machine's root
 #    password is never changed;
-#  - CUPS with a cups-pdf queue "CouponPDF" that prints slips to PDF files in /tmp/cups-pdf.
+#  - CUPS with a cups-pdf queue "CouponPDF" that prints slips to PDF files in /tmp/cups-pdf;
+#  - Mono's LocalMachine registry with the SOFTWARE key that Windows always has (TCRegistry).
 # Safe to run again: what already runs is left alone.
 SSH_ROOT_PASSWORD=${SSH_ROOT_PASSWORD:-coupontest}
 cd "$(dirname "$0")/.."
@@ -38,4 +39,5 @@ fi
 mkdir -p /tmp/cups-pdf && chmod 1777 /tmp/cups-pdf
 sed -i -e 's|^#\?Out .*|Out /tmp/cups-pdf|' -e 's|^#\?AnonDirName .*|AnonDirName /tmp/cups-pdf|' /etc/cups/cups-pdf.conf
 lpstat -p CouponPDF >/dev/null 2>&1 || lpadmin -p CouponPDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
-echo "hosts up: MariaDB 127.0.0.1:3306, sshd 127.0.0.1:22 (root / $SSH_ROOT_PASSWORD), CUPS queue CouponPDF -> /tmp/cups-pdf"
+csharp -e 'Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE");' >/dev/null
+echo "hosts up: MariaDB 127.0.0.1:3306, sshd 127.0.0.1:22 (root / $SSH_ROOT_PASSWORD), CUPS queue CouponPDF -> /tmp/cups-pdf, registry HKLM\\SOFTWARE"
