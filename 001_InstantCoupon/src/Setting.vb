@@ -69,6 +69,8 @@ Public Class Setting
 
         Catch ex As Exception
             Testconnection = False
+            ' Connect may have succeeded before the port failed, so the session is closed here.
+            sshclient.Disconnect()
             MsgBox("ไม่สามารถติดต่อ Server ได้ที่ IP หากมั่นใจว่าใช้ IP ดังกล่าวให้รอ 5 นาทีแล้วลองใหม่ " + TxtIp.Txt, , "หมายเหตุ.")
             Exit Sub
 
@@ -241,7 +243,7 @@ Public Class Setting
                 Txtport.Txt = dr("port").ToString
 
                 ' A NULL in these columns throws. That ends the read here, shows the error, and
-                ' leaves the later fields unread.
+                ' leaves the later fields unread; the reader is closed in the Catch.
                 CheckBox1.Checked = dr("f1_reg")
                 CheckBox2.Checked = dr("f2_reg")
                 CheckBox3.Checked = dr("f3_reg")
@@ -282,6 +284,7 @@ Public Class Setting
             Loop
             dr.Close()
         Catch ex As Exception
+            If dr IsNot Nothing Then dr.Close()
             MsgBox("มีปัญหาในการอ่านข้อมูล Module ReadSetting " & ControlChars.CrLf & ex.Message)
         End Try
 
@@ -412,14 +415,15 @@ Public Class Setting
     End Sub
 
     Private Sub Setting_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Errors while loading are ignored here. ReadSetting reports its own.
+        ' Errors while listing printers and fonts are ignored here. ReadSetting runs after them in
+        ' any case and reports its own.
         Try
             PrinterList()
             FontsList()
-            ReadSetting()
         Catch ex As Exception
 
         End Try
+        ReadSetting()
     End Sub
 
     Private Sub Txtport_Load(sender As Object, e As EventArgs) Handles Txtport.Load
@@ -473,14 +477,14 @@ Public Class Setting
         Dim n As Integer = line1.Length
         ' VB "/" gives a Double and StrDup rounds it to even. With col 30, an 11-character line
         ' gives 9.5 and so 10 spaces, and a 13-character line gives 8.5 and so 8 spaces. A line
-        ' longer than 30 gives a negative count, and StrDup throws.
-        Dim space As String = StrDup(CInt((col - n) / 2), " ")
+        ' longer than 30 gets none.
+        Dim space As String = StrDup(Math.Max(0, CInt((col - n) / 2)), " ")
         textToPrint &= (space & line1 & ControlChars.NewLine)
 
         Dim line2 As String = Module1.line2
         n = line2.Length
 
-        space = StrDup(CInt((col - n) / 2), " ")    'CENTER ALIGNED
+        space = StrDup(Math.Max(0, CInt((col - n) / 2)), " ")    'CENTER ALIGNED
         textToPrint &= (space & line2 & ControlChars.NewLine)
 
     End Sub
@@ -494,11 +498,11 @@ Public Class Setting
 
         line1 = " Login ID :       " & username
         n = line1.Length
-        Dim space As String = StrDup(CInt(col - n), " ")
+        Dim space As String = StrDup(Math.Max(0, CInt(col - n)), " ")
         textToPrint &= (line1 & ControlChars.NewLine)
         line1 = " Password :      " & password
         n = line1.Length
-        space = StrDup(CInt(col - n), " ")
+        space = StrDup(Math.Max(0, CInt(col - n)), " ")
         textToPrint &= (line1 & ControlChars.NewLine)
         line1 = StrDup(col + 10, "*")
         n = line1.Length
@@ -508,7 +512,7 @@ Public Class Setting
         If room.Length > 0 Then
             line1 = "    *** ROOM / ID:       " & room
             n = line1.Length
-            space = StrDup(CInt(col - n), " ")
+            space = StrDup(Math.Max(0, CInt(col - n)), " ")
             textToPrint &= (line1 & ControlChars.NewLine)
             textToPrint &= (ControlChars.NewLine)
         End If
@@ -568,7 +572,8 @@ Public Class Setting
             ' character. charFitted is how many characters fit on this page.
             e.Graphics.MeasureString(Mid(textToPrint, counter + 1), font, New SizeF(Printing_Area_Width, Printing_Area_height), sf, charFitted, linesFilled)
 
-            e.Graphics.DrawString(textToPrint.Substring(counter, charFitted), New Font(ifont, isize, FontStyle.Bold), Brushes.Black, Printing_Area, sf)
+            e.Graphics.DrawString(textToPrint.Substring(counter, charFitted), font, Brushes.Black, Printing_Area, sf)
+            font.Dispose()
 
             'increment our index marker
             counter += charFitted

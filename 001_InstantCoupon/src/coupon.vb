@@ -75,7 +75,7 @@ Public Class coupon
             ' PageUp lowers the count but not below 1, and PageDown raises it.
             Case Keys.PageUp
                 notxt.Txt = Val(notxt.Txt) - 1
-                If notxt.Txt = "0" Then
+                If Val(notxt.Txt) < 1 Then
                     notxt.Txt = "1"
                     Beep()
                 End If
@@ -149,9 +149,7 @@ Public Class coupon
                 serverStatus()
             End If
         Catch ex
-
-
-
+            MsgBox("มีปัญหาในการอ่านข้อมูล " & ControlChars.CrLf & ex.Message)
         End Try
 
     End Sub
@@ -193,7 +191,7 @@ Public Class coupon
 
         ' An empty column 3 means the slot has no policy, so the key only beeps. Column 2 decides
         ' whether an ID is required, and column 1 is the displayed name.
-        If policyName(CouponSelect, 3).Length > 0 Then
+        If Len(policyName(CouponSelect, 3)) > 0 Then
             updateno()
 
             If policyName(CouponSelect, 2) Then
@@ -302,13 +300,13 @@ Public Class coupon
                         Return True
                     Else
 
-                        Return True
+                        Return False
                     End If
                 Else
-                    Return True
+                    Return False
                 End If
             Else
-                Return True
+                Return False
             End If
 
         Else
@@ -429,8 +427,11 @@ Public Class coupon
 
                     waste1 = Prefix & lastnumber
                     done = createuser(i, waste1, waste2, itx, ListBox1.Items.Item(j - 1))
-                    If done Then Update_isbsgsetting()
-                    print(waste1, waste2, ListBox1.Items.Item(j - 1))
+                    ' A coupon whose login was not created is not printed.
+                    If done Then
+                        Update_isbsgsetting()
+                        print(waste1, waste2, ListBox1.Items.Item(j - 1))
+                    End If
                 Next
             Else
                 Beep()
@@ -453,8 +454,10 @@ Public Class coupon
                 waste3 = TcTxtID.Txt
             End If
             done = createuser(i, waste1, waste2, itx, waste3)
-            If done Then Update_isbsgsetting()
-            print(waste1, waste2, waste3)
+            If done Then
+                Update_isbsgsetting()
+                print(waste1, waste2, waste3)
+            End If
         End If
 
     End Sub
@@ -479,14 +482,14 @@ Public Class coupon
         textToPrint = ""
         fstring = line1
         width = fstring.Length
-        ' line1 and line2 must be at most col characters, because a negative count makes New
-        ' String throw. A 10-character line gets (30 - 10) / 2 = 10 leading spaces.
-        bname = New String(" "c, (col - width) / 2)
+        ' A 10-character line gets (30 - 10) / 2 = 10 leading spaces; a line longer than col gets
+        ' none.
+        bname = New String(" "c, Math.Max(0, (col - width) / 2))
         textToPrint += bname & fstring & Environment.NewLine
 
         fstring = line2
         width = fstring.Length
-        fillerL = New String(" "c, (col - width) / 2)
+        fillerL = New String(" "c, Math.Max(0, (col - width) / 2))
         textToPrint += fillerL & fstring & Environment.NewLine
 
 
@@ -506,13 +509,13 @@ Public Class coupon
         fstring = " Login ID :       " & username
         a = fstring.Length
 
-        fillerL = New String(" ", (col - a))
+        fillerL = New String(" ", Math.Max(0, col - a))
         textToPrint += fstring & Environment.NewLine
 
         fstring = " Password :      " & password
         a = fstring.Length
 
-        fillerL = New String(" ", (col - a))
+        fillerL = New String(" ", Math.Max(0, col - a))
         textToPrint += fstring & Environment.NewLine
         fstring = New String("*", col + 10)
 
@@ -588,7 +591,8 @@ Public Class coupon
         ' so the next print starts from the beginning.
         e.Graphics.MeasureString(Mid(textToPrint, pos + 1), font, New SizeF(twid, lineHeight), stringFormat, charactersOnPage, linesPerPage)
 
-        e.Graphics.DrawString(textToPrint.Substring(pos, charactersOnPage), New Drawing.Font(ifont, isize, FontStyle.Bold), Brushes.Black, layoutArea, stringFormat)
+        e.Graphics.DrawString(textToPrint.Substring(pos, charactersOnPage), font, Brushes.Black, layoutArea, stringFormat)
+        font.Dispose()
 
         pos += charactersOnPage
         If pos < textToPrint.Length Then

@@ -96,7 +96,7 @@ Public Class Pelvivel
         If Not _img Is Nothing Then
             _img.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
             Dim arr() As Byte
-            arr = ms.GetBuffer
+            arr = ms.ToArray
             ms.Close()
             cmd.Parameters.AddWithValue("@img", arr)
         Else
@@ -128,7 +128,7 @@ Public Class Pelvivel
         If Not _img Is Nothing Then
             _img.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
             Dim arr() As Byte
-            arr = ms.GetBuffer
+            arr = ms.ToArray
             ms.Close()
             cmd.Parameters.AddWithValue("@img", arr)
         Else
@@ -180,8 +180,9 @@ Public Class Pelvivel
                         ByVal con As MySqlConnection, _
                         ByVal bypasscheck As Boolean) As Boolean
         Try
+            ' The statement's quotes delimit its values, so only its backslashes are escaped.
             If bypasscheck = False Then
-                sql = replace(sql)
+                sql = sql.Replace("\", "\\")
             End If
             Dim i As Integer = 0
             Dim ms As New MemoryStream
@@ -189,7 +190,7 @@ Public Class Pelvivel
             If Not _img Is Nothing Then
                 _img.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
                 Dim arr() As Byte
-                arr = ms.GetBuffer
+                arr = ms.ToArray
                 ms.Close()
                 cmd.Parameters.AddWithValue("@img", arr)
             Else
@@ -219,7 +220,7 @@ Public Class Pelvivel
             If Not _img Is Nothing Then
                 _img.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
                 Dim arr() As Byte
-                arr = ms.GetBuffer
+                arr = ms.ToArray
                 ms.Close()
                 cmdDb.Parameters.AddWithValue("@img", arr)
             Else
@@ -253,7 +254,7 @@ Public Class Pelvivel
             If Not _img Is Nothing Then
                 _img.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
                 Dim arr() As Byte
-                arr = ms.GetBuffer
+                arr = ms.ToArray
                 ms.Close()
                 cmd.Parameters.AddWithValue("@img", arr)
             Else
@@ -388,7 +389,7 @@ Public Class Pelvivel
             If Not _img Is Nothing Then
                 _img.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
                 Dim arr() As Byte
-                arr = ms.GetBuffer
+                arr = ms.ToArray
                 ms.Close()
                 cmdDb.Parameters.AddWithValue("@img", arr)
             Else
@@ -421,7 +422,7 @@ Public Class Pelvivel
             If Not _img Is Nothing Then
                 _img.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
                 Dim arr() As Byte
-                arr = ms.GetBuffer
+                arr = ms.ToArray
                 ms.Close()
                 cmd.Parameters.AddWithValue("@img", arr)
             Else
@@ -543,7 +544,7 @@ Public Class Pelvivel
             da.Fill(dt)
 
         Catch ex As Exception
-
+            Throw
         End Try
         getTable = dt
     End Function
@@ -885,7 +886,7 @@ Public Class Pelvivel
 
         _tbl = getTable(sql, con)
 
-        If _tbl.Rows.Count = 1 Then
+        If _tbl.Rows.Count >= 1 Then
             Return True
         Else
             Return False
@@ -896,7 +897,7 @@ Public Class Pelvivel
 
         _tbl = getTableAccess(sql, con)
 
-        If _tbl.Rows.Count = 1 Then
+        If _tbl.Rows.Count >= 1 Then
             Return True
         Else
             Return False

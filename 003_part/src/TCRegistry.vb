@@ -9,7 +9,8 @@ Public Class TCRegistry
 
         Try
 
-            If check_Registry(regnameandKey) = False Then
+            ' The last segment names a value under the key that the segments before it name.
+            If Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\" & regnameandKey.Substring(0, regnameandKey.LastIndexOf("\")), split(UBound(split)), Nothing) Is Nothing Then
                 If UBound(split) > 0 Then
                     For i = 0 To UBound(split) - 1
                         parent = parent & split(i) & "\"
@@ -48,8 +49,9 @@ Public Class TCRegistry
     End Function
     Public Function check_Registry(ByVal Regname As String) As Boolean
         Try
-            Dim rkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\" & Regname)
-            If Not rkey Is Nothing Then Return True Else Return False
+            Using rkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\" & Regname)
+                If Not rkey Is Nothing Then Return True Else Return False
+            End Using
         Catch ex As Exception
             Return False
         End Try
@@ -57,26 +59,28 @@ Public Class TCRegistry
     Public Function check_RegistryParentandKey(ByVal Parent As String, ByVal Keyname As String, ByRef returnValue As String) As Boolean
 
         Try
-            Dim rkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\" & Parent, True)
-            If Not rkey Is Nothing Then
-                ' Returns True even when the value is absent, leaving returnValue as Nothing.
-                returnValue = rkey.GetValue(Keyname)
-                Return True
-            Else
-                Return False
-            End If
+            Using rkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\" & Parent, True)
+                If Not rkey Is Nothing Then
+                    ' Returns True even when the value is absent, leaving returnValue as Nothing.
+                    returnValue = rkey.GetValue(Keyname)
+                    Return True
+                Else
+                    Return False
+                End If
+            End Using
         Catch ex As Exception
             Return False
         End Try
     End Function
     Public Function get_regvalue(ByVal parent As String, ByVal KeyName As String, ByRef returnValue As String) As Boolean
         Try
-            Dim rkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\" & parent, True)
-            Dim value As String
-            ' A missing value gives Nothing and still returns True. A missing parent key throws on
-            ' Nothing and returns False with "".
-            value = rkey.GetValue(KeyName)
-            returnValue = value
+            Using rkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\" & parent, True)
+                Dim value As String
+                ' A missing value gives Nothing and still returns True. A missing parent key throws on
+                ' Nothing and returns False with "".
+                value = rkey.GetValue(KeyName)
+                returnValue = value
+            End Using
 
             Return True
         Catch ex As Exception
@@ -87,8 +91,9 @@ Public Class TCRegistry
 
     Private Function create_LoopRegistry(ByVal parent As String, ByVal regname As String) As Boolean
         Try
-            Dim rkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\" & parent, True)
-            rkey.CreateSubKey(regname)
+            Using rkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\" & parent, True)
+                rkey.CreateSubKey(regname).Close()
+            End Using
             Return True
         Catch ex As Exception
             Return False
@@ -117,8 +122,9 @@ Public Class TCRegistry
                     currentparent &= regparent(i) & "\"
                 Next
                 currentparent = currentparent.Substring(0, Len(currentparent) - 1)
-                Dim rkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\" & currentparent, True)
-                rkey.SetValue(KeyName, DefaultValue)
+                Using rkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\" & currentparent, True)
+                    rkey.SetValue(KeyName, DefaultValue)
+                End Using
                 Return True
             Else
                 Return False
@@ -131,8 +137,9 @@ Public Class TCRegistry
     Public Function set_regvalue(ByVal parent As String, ByVal KeyName As String, ByVal value As String) As Boolean
         Try
             ' The parent key is not created here, so a missing parent returns False.
-            Dim rkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\" & parent, True)
-            rkey.SetValue(KeyName, value)
+            Using rkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\" & parent, True)
+                rkey.SetValue(KeyName, value)
+            End Using
             Return True
         Catch ex As Exception
             Return False

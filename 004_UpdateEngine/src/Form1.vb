@@ -199,10 +199,11 @@ Public Class Form1
         Dim Con As Boolean = IsConnectedToInternet()
         If Con = True Then
             LastestVersion = GetLastestVersion()
+            If LastestVersion.Length = 0 Then Return 1
             LastestVersion = LastestVersion.Remove(0, 1)
             CurrentVersion = CurrentVersion.Remove(0, 1)
             Panel1.Visible = False
-            If CSng(LastestVersion) <= CSng(CurrentVersion) Then
+            If New Version(LastestVersion) <= New Version(CurrentVersion) Then
                 TopMost = False
                 MsgBox(msg1)
                 End
@@ -383,6 +384,7 @@ Public Class Form1
                 Next
             End Using
         Catch ex As Exception
+            Throw New Exception(msg3, ex)
         End Try
 
     End Sub
@@ -434,6 +436,7 @@ Public Class Form1
                     End If
 
                 Catch ex As Exception
+                    Throw
                 End Try
 
             Next

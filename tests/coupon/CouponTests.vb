@@ -35,7 +35,10 @@ Public Class CouponTests
         Assert.Equal("1 Day", f.Label2.Text)
         Assert.Equal("F2", f.Label5.Text)
         Assert.True(f.Panel3.Visible)
+        ' An empty slot, and one that no setting was read into, only beep.
         Key(f, Keys.F3)
+        policyName(3, 3) = Nothing
+        Key(f, Keys.F4)
         Assert.Equal("1 Day", f.Label2.Text)
         Key(f, Keys.F1)
         Assert.Equal("1 Hour", f.Label2.Text)
@@ -64,6 +67,16 @@ Public Class CouponTests
         Assert.Contains("Free WiFi", slip)
         Assert.Contains("Login ID : T1", Text.RegularExpressions.Regex.Replace(slip, "\s+", " "))
         Assert.Contains(CStr(rows.Rows(0)("a_passwd")), slip)
+        ' A login and a place name longer than the slip's column still print.
+        SetSetting("cpprefix", "ABCD")
+        SetSetting("lastnumber", 123456789)
+        SetSetting("placename", "The Grand Riverside Boutique Hotel Bangkok")
+        ModReadSetting()
+        since = Now
+        Key(f, Keys.F9)
+        slip = Text.RegularExpressions.Regex.Replace(Slips(since, 1).Single, "\s+", " ")
+        Assert.Contains("ABCD123456790", slip)
+        Assert.Contains("Boutique Hotel", slip)
         f.Close()
     End Sub
 
@@ -76,8 +89,15 @@ Public Class CouponTests
         ' ID required and empty: a beep, nothing made.
         Key(f, Keys.F9)
         Assert.Equal(0, Accounts("T").Rows.Count)
-        ' No printer.
+        ' The tunnel lost after the start: no login, so nothing is saved or printed.
         f.TcTxtID.Txt = "A123456"
+        Dim printed As Boolean
+        AddHandler f.PrintDocument1.BeginPrint, Sub() printed = True
+        sshclient.Disconnect()
+        Key(f, Keys.F9)
+        Assert.False(printed)
+        Assert.Equal(0, CInt(LocalScalar("select lastnumber from ibsgsetting")))
+        ' No printer.
         iPrinter = ""
         Key(f, Keys.F9)
         Assert.Contains("ไม่ได้กำหนดเครื่อง...กรุณากำหนดเครื่องพิมพ์ก่อน", Messages)

@@ -137,9 +137,12 @@ Public Class SettingTests
         s.Show()
         s.CboPrinter.Text = "CouponPDF"
         s.TabControl1.SelectedTab = s.TabPage3
+        ' A place name longer than the slip's column still prints.
+        line1 = "The Grand Riverside Boutique Hotel Bangkok"
         Dim since = Now.AddSeconds(-1)
         s.Button17.PerformClick()
         Dim slip = Slips(since, 1).Single
+        Assert.Contains("Boutique Hotel", slip)
         Assert.Contains("3201-test", slip)
         Assert.Contains("1234-test", slip)
         s.Close()

@@ -83,15 +83,16 @@ Public Class PartTests
         Assert.IsType(Of DBNull)(p.getTable("select img from item", con).Rows(0)(0))
         Assert.False(p.update("update item set qty = 2 where name = 'none'", img, con))
         Assert.True(p.add("insert into item (qty) values (3)", Nothing, con, False))
-        ' Unless bypassed, the whole text is escaped, so a quoted value breaks it.
-        Assert.False(p.add("insert into item (name) values ('a')", Nothing, con, False))
+        ' Unless bypassed, the statement's backslashes are escaped and its quotes kept.
+        Assert.True(p.add("insert into item (name) values ('a\b')", Nothing, con, False))
+        Assert.Equal(1, p.getTable("select * from item where name = 'a\\b'", con).Rows.Count)
         Assert.True(p.add("insert into item (name) values ('a')", Nothing, con, True))
         Assert.True(p.add("insert into item (name) values ('b')", con))
         Assert.False(p.add("insert into nosuch values (1)", con))
-        Assert.Equal(0, p.getTable("select * from nosuch", con).Rows.Count)
+        Assert.Throws(Of MySqlException)(Function() p.getTable("select * from nosuch", con))
         Assert.True(p.delete("delete from item where name = 'b'", con))
         Assert.False(p.delete("delete from item where name = 'b'", con))
-        Assert.Equal(3, p.getTable("select * from item", con).Rows.Count)
+        Assert.Equal(4, p.getTable("select * from item", con).Rows.Count)
     End Sub
 
     <Fact>
@@ -123,7 +124,7 @@ Public Class PartTests
         Assert.Equal("p", t.Rows(0)("paperid"))
         Assert.Equal(Of Byte)(&HFF, t.Rows(0)("img")(0))
         Assert.True(p.CheckExistBySqlAccess(db, "select * from ibsguser where userid = 'u1'"))
-        Assert.False(p.CheckExistBySqlAccess(db, "select * from ibsguser"))
+        Assert.True(p.CheckExistBySqlAccess(db, "select * from ibsguser"))
         db.Close()
         IO.File.Delete(file)
     End Sub
@@ -143,8 +144,10 @@ Public Class PartTests
             Assert.True(r.set_regvalue("parttest\App\Ui", "Color", "Blue"))
             Assert.True(r.check_RegistryParentandKey("parttest\App\Ui", "Color", v))
             Assert.Equal("Blue", v)
-            Assert.True(r.check_get_and_Create("parttest\App\Ui", "", v))
-            Assert.Null(v)
+            ' A value that exists is read, not replaced by the default.
+            v = ""
+            Assert.True(r.check_get_and_Create("parttest\App\Ui\Color", "Red", v))
+            Assert.Equal("Blue", v)
 
             Assert.False(r.check_get_and_Create("parttest", "x", v))
             Assert.False(r.check_get_and_Create("parttest\Color", "x", v))

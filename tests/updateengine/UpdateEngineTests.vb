@@ -147,9 +147,16 @@ Public Class UpdateEngineTests
     End Sub
 
     <Fact>
-    Public Sub OnlineUpdateStopsOnSameVersionAndOnFailedDownload()
-        Serve("V1.01", False)
-        Run(prog, $"p{caller.Id} len-GB cV1.01 s{url} a0", Sub() Click("OK")) ' msg1: already the latest
+    Public Sub OnlineUpdateStopsOnNewerVersionMissingTagAndFailedDownload()
+        Serve("V1.09", False)
+        ' No tag.txt there: the updater's exit call ends it, with no question left open.
+        Run(prog, $"p{caller.Id} len-GB cV1.00 s{url}missing/ a0", Sub()
+                                                                 End Sub)
+        Assert.False(caller.HasExited)
+        AssertProgramUnchanged()
+
+        ' V1.010 (build 10) is newer than V1.09 (build 9).
+        Run(prog, $"p{caller.Id} len-GB cV1.010 s{url} a0", Sub() Click("OK")) ' msg1: already the latest
         Assert.False(caller.HasExited)
         Assert.False(File.Exists(Path.Combine(prog, "update.zip")))
         AssertProgramUnchanged()
@@ -157,10 +164,26 @@ Public Class UpdateEngineTests
         Run(prog, $"p{caller.Id} len-GB cV1.00 s{url} a0", Sub()
                                                              Click("OK") ' msg2
                                                              Click("OK") ' msg7: download failed
-                                                             Click("OK") ' msg17: backup failed
+                                                             Click("OK") ' msg18 with msg3: no zip to extract
                                                          End Sub)
         AssertProgramUnchanged()
         Assert.False(Directory.Exists(Path.Combine(prog, "BackUp")))
+    End Sub
+
+    <Fact>
+    Public Sub OnlineUpdateReportsAFileItCannotReplace()
+        Serve("V1.01", True)
+        Dim locked = Path.Combine(prog, "InstantCoupon.exe")
+        Process.Start("chattr", $"+i {locked}").WaitForExit()
+        Try
+            Run(prog, $"p{caller.Id} len-GB cV1.00 s{url} a0", Sub()
+                                                                 Click("OK") ' msg2
+                                                                 Click("OK") ' msg18: the copy failed
+                                                             End Sub)
+        Finally
+            Process.Start("chattr", $"-i {locked}").WaitForExit()
+        End Try
+        Assert.Equal("old data", Read(prog, "data/a.txt"))
     End Sub
 
     <Fact>
