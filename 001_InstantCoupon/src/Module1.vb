@@ -121,7 +121,7 @@ Module Module1
         Return CInt(DBcmd.ExecuteScalar) >= TrialCoupons
     End Function
 
-    Sub Update_isbsgsetting()
+    Sub Update_ibsgsetting()
         DBcmd.Connection = dbcon
         DBcmd.CommandText = "Update ibsgsetting set lastnumber = ? where id = 1"
         DBcmd.Parameters.Clear()

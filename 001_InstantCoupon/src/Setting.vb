@@ -608,13 +608,13 @@ Public Class Setting
         Panel1.Enabled = sender.checked
     End Sub
 
-    Private Sub TcRegister1_Activated() Handles TcRegister2.Activated
+    Private Sub TcRegister2_Activated() Handles TcRegister2.Activated
         license = True
         coupon.Text = getVersion()
 
     End Sub
 
-    Private Sub TcRegister1_DeActivated() Handles TcRegister2.DeActivated
+    Private Sub TcRegister2_DeActivated() Handles TcRegister2.DeActivated
         license = False
         MsgBox("โปรแกรมปรับสถานะเป็นชุดทดลอง", , "หมายเหตุ")
         Dim runver = getVersion()

@@ -10,9 +10,9 @@ Public Class coupon
     Dim id As Long
     Dim i, j As Integer
     Dim l As Long
-    Dim waste1 As String
-    Dim waste2 As String
-    Dim waste3 As String
+    Dim loginName As String
+    Dim loginPassword As String
+    Dim paperId As String
     Dim textToPrint As String
     Dim col As Integer = 30
     Dim found As Boolean
@@ -417,7 +417,7 @@ Public Class coupon
                     l = SecureNext(1, Maxpassword)
                     ' The "D" format pads with leading zeros to MaxcharPassword digits, so 42 with
                     ' 6 digits prints as "000042". Longer numbers are not cut.
-                    waste2 = l.ToString("D" & MaxcharPassword)
+                    loginPassword = l.ToString("D" & MaxcharPassword)
 
                     ' lastnumber is advanced before the login is built, so each coupon gets the
                     ' next number after Prefix.
@@ -425,12 +425,12 @@ Public Class coupon
                     ' Label6 holds column 3 of the selected policy, used here as p_id.
                     i = CInt(Label6.Text)
 
-                    waste1 = Prefix & lastnumber
-                    done = createuser(i, waste1, waste2, itx, ListBox1.Items.Item(j - 1))
+                    loginName = Prefix & lastnumber
+                    done = createuser(i, loginName, loginPassword, itx, ListBox1.Items.Item(j - 1))
                     ' A coupon whose login was not created is not printed.
                     If done Then
-                        Update_isbsgsetting()
-                        print(waste1, waste2, ListBox1.Items.Item(j - 1))
+                        Update_ibsgsetting()
+                        print(loginName, loginPassword, ListBox1.Items.Item(j - 1))
                     End If
                 Next
             Else
@@ -442,21 +442,21 @@ Public Class coupon
         Else
 
             l = SecureNext(1, Maxpassword)
-            waste2 = l.ToString("D" & MaxcharPassword)
+            loginPassword = l.ToString("D" & MaxcharPassword)
 
             lastnumber = lastnumber + 1
             i = CInt(Label6.Text)
 
-            waste1 = Prefix & lastnumber
-            waste3 = ""
+            loginName = Prefix & lastnumber
+            paperId = ""
             ' The ID is stored and printed only when the selected policy shows the ID panel.
             If Panel3.Visible Then
-                waste3 = TcTxtID.Txt
+                paperId = TcTxtID.Txt
             End If
-            done = createuser(i, waste1, waste2, itx, waste3)
+            done = createuser(i, loginName, loginPassword, itx, paperId)
             If done Then
-                Update_isbsgsetting()
-                print(waste1, waste2, waste3)
+                Update_ibsgsetting()
+                print(loginName, loginPassword, paperId)
             End If
         End If
 

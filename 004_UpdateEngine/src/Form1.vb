@@ -505,8 +505,8 @@ Public Class Form1
     Private Sub copyFolder(ByVal FromLocation As String, ByVal ToLocation As String)
         My.Computer.FileSystem.CopyDirectory(FromLocation, ToLocation, True)
     End Sub
-    Private Function GetFileName(ByVal URL As String) As String
-        If URL.IndexOf(IO.Path.DirectorySeparatorChar) = -1 Then Return String.Empty
-        Return "\" + URL.Substring(URL.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
+    Private Function GetFileName(ByVal filePath As String) As String
+        If filePath.IndexOf(IO.Path.DirectorySeparatorChar) = -1 Then Return String.Empty
+        Return "\" + filePath.Substring(filePath.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)
     End Function
 End Class
