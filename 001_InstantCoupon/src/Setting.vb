@@ -493,26 +493,18 @@ Public Class Setting
 
         ' This is col + 10, a line of 40 asterisks.
         Dim line1 As String = StrDup(col + 10, "*")
-        Dim n As String = line1.Length
         textToPrint &= (line1 & ControlChars.NewLine)
 
         line1 = " Login ID :       " & username
-        n = line1.Length
-        Dim space As String = StrDup(Math.Max(0, CInt(col - n)), " ")
         textToPrint &= (line1 & ControlChars.NewLine)
         line1 = " Password :      " & password
-        n = line1.Length
-        space = StrDup(Math.Max(0, CInt(col - n)), " ")
         textToPrint &= (line1 & ControlChars.NewLine)
         line1 = StrDup(col + 10, "*")
-        n = line1.Length
         textToPrint &= (line1 & ControlChars.NewLine)
 
         ' The room line is printed only when a room is given.
         If room.Length > 0 Then
             line1 = "    *** ROOM / ID:       " & room
-            n = line1.Length
-            space = StrDup(Math.Max(0, CInt(col - n)), " ")
             textToPrint &= (line1 & ControlChars.NewLine)
             textToPrint &= (ControlChars.NewLine)
         End If
@@ -557,20 +549,14 @@ Public Class Setting
             area_width = e.MarginBounds.Width
             area_height = e.MarginBounds.Height
 
-
-            Dim Printing_Area_Width As Integer = area_width / 1
-            Dim Printing_Area_height As Integer = area_height
-            Dim Printing_Area_Start_Position_X As Integer = Start_Position_X
-            Dim printing_area_Start_Position_Y As Integer = Start_Position_Y
-
-            Dim Printing_Area As New Rectangle(Printing_Area_Start_Position_X, printing_area_Start_Position_Y, Printing_Area_Width, Printing_Area_height)
+            Dim Printing_Area As New Rectangle(Start_Position_X, Start_Position_Y, area_width, area_height)
             Dim sf As New StringFormat(StringFormatFlags.LineLimit)
             Dim charFitted As Integer
             Dim linesFilled As Integer
 
             ' Mid is 1-based, so counter + 1 here and Substring(counter) below start at the same
             ' character. charFitted is how many characters fit on this page.
-            e.Graphics.MeasureString(Mid(textToPrint, counter + 1), font, New SizeF(Printing_Area_Width, Printing_Area_height), sf, charFitted, linesFilled)
+            e.Graphics.MeasureString(Mid(textToPrint, counter + 1), font, New SizeF(area_width, area_height), sf, charFitted, linesFilled)
 
             e.Graphics.DrawString(textToPrint.Substring(counter, charFitted), font, Brushes.Black, Printing_Area, sf)
             font.Dispose()
@@ -617,15 +603,13 @@ Public Class Setting
     Private Sub TcRegister2_DeActivated() Handles TcRegister2.DeActivated
         license = False
         MsgBox("โปรแกรมปรับสถานะเป็นชุดทดลอง", , "หมายเหตุ")
-        Dim runver = getVersion()
 
-        coupon.Text = runver + " [ชุดทดลอง] "
+        coupon.Text = getVersion() + " [ชุดทดลอง] "
 
     End Sub
 
     Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
-        Dim proc = New Process()
-        proc = Process.GetCurrentProcess()
+        Dim proc = Process.GetCurrentProcess()
         Dim fWrite As String
         ' Each argument is a one-letter tag followed by its value, separated by spaces, so a value
         ' containing a space would split.

@@ -130,7 +130,6 @@ Public Class coupon
 
     End Sub
     Private Sub coupon_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ex As Exception
         Try
             Me.Text = getVersion()
             check_license()
@@ -148,7 +147,7 @@ Public Class coupon
                 openServer()
                 serverStatus()
             End If
-        Catch ex
+        Catch ex As Exception
             MsgBox("มีปัญหาในการอ่านข้อมูล " & ControlChars.CrLf & ex.Message)
         End Try
 
@@ -251,7 +250,6 @@ Public Class coupon
     Function createuser(ByVal pid As Integer, ByVal login As String, ByVal passwd As String, ByVal concurrent As Integer, ByVal ppid As String) As Boolean
         Dim DT As System.Data.DataTable
         If Testconnection Then
-            DT = New System.Data.DataTable
             ' Login and password are passed as parameters. Only the numeric values and the
             ' generated date are built into the SQL text.
             sql = "insert into account (p_id,a_login,a_passwd,a_concurrent,a_build_by,a_expire_date,a_build_date,a_comment,a_active_state) values (" & pid & ",@login, @passwd, " & concurrent & ",'admin','0000-00-00','" & GetDate("en-GB", Now.ToString) & "','',1)"
@@ -497,29 +495,18 @@ Public Class coupon
     End Sub
     Sub ItemsToBePrinted(ByVal username As String, ByVal password As String, ByVal room As String)
         Dim fstring As String
-        Dim a As String
-        Dim fillerL As String
-        Dim fillerR As String
 
         ' The separator is col + 10 = 40 asterisks, wider than the centred header.
         fstring = New String("*", col + 10)
-        a = fstring.Length
         textToPrint += fstring & Environment.NewLine
 
         fstring = " Login ID :       " & username
-        a = fstring.Length
-
-        fillerL = New String(" ", Math.Max(0, col - a))
         textToPrint += fstring & Environment.NewLine
 
         fstring = " Password :      " & password
-        a = fstring.Length
-
-        fillerL = New String(" ", Math.Max(0, col - a))
         textToPrint += fstring & Environment.NewLine
         fstring = New String("*", col + 10)
 
-        a = fstring.Length
         textToPrint += fstring & Environment.NewLine
 
         ' Values longer than 5 characters can only come from the ID box, since room numbers are
@@ -535,8 +522,6 @@ Public Class coupon
             If fstring.Length > col Then
                 fstring = fstring.Substring(0, col)
             End If
-            a = fstring.Length
-            fillerR = New String(" ", (col - a))
             textToPrint += fstring & Environment.NewLine
             textToPrint += Environment.NewLine
 
@@ -570,14 +555,10 @@ Public Class coupon
         Dim leftt As Integer
         Dim layoutArea As Rectangle
 
-        With PrintDocument1.DefaultPageSettings
-            lineHeight = e.MarginBounds.Height
-            twid = e.MarginBounds.Width
-            leftM = e.MarginBounds.Left
-            leftt = e.MarginBounds.Top
-        End With
-
-        Dim lpp As Integer = lineHeight / 1
+        lineHeight = e.MarginBounds.Height
+        twid = e.MarginBounds.Width
+        leftM = e.MarginBounds.Left
+        leftt = e.MarginBounds.Top
 
         layoutArea = New Drawing.Rectangle(leftM, leftt, twid, lineHeight)
 

@@ -10,7 +10,6 @@ Public Class Pelvivel
 
     Dim _tbl As New DataTable
     Dim Sql As String
-    Dim waste1 As String
 
     Dim myfield(20, 3) As String
     Dim counter As Integer
@@ -74,8 +73,6 @@ Public Class Pelvivel
         End Try
     End Function
     Public Function Total_Record_Count(ByVal con As MySqlConnection, ByVal Tblname As String) As Long
-        Dim i As Integer = 0
-        Dim ms As New MemoryStream
         Sql = "Select count(*) as totalrecord from " & Tblname
         With cmd
             .Connection = con
@@ -303,7 +300,6 @@ Public Class Pelvivel
                                 ByVal Fvalue As String) As Boolean
 
 
-        Dim EnvTy As String = ""
         Dim i As Integer = 0
 
 
@@ -346,7 +342,6 @@ Public Class Pelvivel
                              ByVal FieldName As String, _
                              ByVal Ty As String, _
                              ByVal Value As String) As Boolean
-        Dim EnvTy As String = ""
         Dim i As Integer = 0
 
         If con.State = ConnectionState.Closed Then

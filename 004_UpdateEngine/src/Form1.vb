@@ -196,8 +196,7 @@ Public Class Form1
     End Sub
 
     Function perform_update() As Integer
-        Dim Con As Boolean = IsConnectedToInternet()
-        If Con = True Then
+        If IsConnectedToInternet() Then
             LastestVersion = GetLastestVersion()
             If LastestVersion.Length = 0 Then Return 1
             LastestVersion = LastestVersion.Remove(0, 1)
@@ -374,10 +373,8 @@ Public Class Form1
     End Sub
     Sub unzip(ByVal pUpdatePath As String)
         Try
-            Dim zipPath As String = pUpdatePath
-
             Dim folder As String = pUpdatePath.Substring(0, pUpdatePath.Length - 4)
-            Using zip As ZipFile = ZipFile.Read(zipPath)
+            Using zip As ZipFile = ZipFile.Read(pUpdatePath)
                 Dim e As ZipEntry
                 For Each e In zip
                     e.Extract(folder, ExtractExistingFileAction.OverwriteSilently)
