@@ -1,6 +1,6 @@
 Imports InstantCoupon
 
-' The main window's jobs (C1 to C7), each through coupon as the program shows it.
+' The main window's jobs, each through coupon as the program shows it.
 Public Class CouponTests
 
     <Fact>

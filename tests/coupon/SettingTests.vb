@@ -1,6 +1,6 @@
 Imports InstantCoupon
 
-' Settings' jobs (S1 to S7), each through Login, Setting and PolicyList as the program shows them.
+' Settings' jobs, each through Login, Setting and PolicyList as the program shows them.
 Public Class SettingTests
 
     <Fact>
