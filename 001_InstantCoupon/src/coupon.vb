@@ -549,18 +549,18 @@ Public Class coupon
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim font As New Drawing.Font(ifont, isize, FontStyle.Bold)
 
-        Dim lineHeight As Integer
-        Dim twid As Integer
-        Dim leftM As Integer
-        Dim leftt As Integer
+        Dim areaHeight As Integer
+        Dim areaWidth As Integer
+        Dim areaLeft As Integer
+        Dim areaTop As Integer
         Dim layoutArea As Rectangle
 
-        lineHeight = e.MarginBounds.Height
-        twid = e.MarginBounds.Width
-        leftM = e.MarginBounds.Left
-        leftt = e.MarginBounds.Top
+        areaHeight = e.MarginBounds.Height
+        areaWidth = e.MarginBounds.Width
+        areaLeft = e.MarginBounds.Left
+        areaTop = e.MarginBounds.Top
 
-        layoutArea = New Drawing.Rectangle(leftM, leftt, twid, lineHeight)
+        layoutArea = New Drawing.Rectangle(areaLeft, areaTop, areaWidth, areaHeight)
 
         Dim stringFormat As New Drawing.StringFormat(Drawing.StringFormatFlags.LineLimit)
 
@@ -570,7 +570,7 @@ Public Class coupon
 
         ' pos keeps the print offset across PrintPage calls. It is reset to 0 after the last page
         ' so the next print starts from the beginning.
-        e.Graphics.MeasureString(Mid(textToPrint, pos + 1), font, New SizeF(twid, lineHeight), stringFormat, charactersOnPage, linesPerPage)
+        e.Graphics.MeasureString(Mid(textToPrint, pos + 1), font, New SizeF(areaWidth, areaHeight), stringFormat, charactersOnPage, linesPerPage)
 
         e.Graphics.DrawString(textToPrint.Substring(pos, charactersOnPage), font, Brushes.Black, layoutArea, stringFormat)
         font.Dispose()
