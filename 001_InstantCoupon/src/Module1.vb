@@ -103,11 +103,7 @@ Module Module1
     End Sub
 
     Function getTable(ByVal sql As String) As DataTable
-        Dim dt As New DataTable
-        Using da As New MySqlDataAdapter(sql, con)
-            da.Fill(dt)
-        End Using
-        Return dt
+        Return New Pelvivel().getTable(sql, con)
     End Function
 
     ' Gives the date in the culture's calendar, in the form MySQL takes.
